@@ -1,0 +1,109 @@
+Public Class FrmPlus
+    ''' <summary>
+    ''' Purchase link of the item last shown; it stays empty until ShowItem finds a matching title.
+    ''' </summary>
+    Dim Buyit As String = ""
+    Private Sub FrmPlus_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Click
+        Me.TopMost = True
+    End Sub
+
+    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.BringToFront()
+    End Sub
+
+    ''' <summary>
+    ''' Loads one category's feed into the hidden TxtData box, whose lines GetItems and ShowItem
+    ''' read back as the only copy of the data.
+    ''' </summary>
+    Public Sub GetPlus(ByVal type)
+        TxtData.Clear()
+        LstSale.Items.Clear()
+        LstItem.Items.Clear()
+        Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("http://deals-feed.example/rss/" & type & ".txt")
+        Dim response As System.Net.HttpWebResponse = request.GetResponse()
+        Dim reader As New System.IO.StreamReader(response.GetResponseStream())
+        Dim pageContent As String = reader.ReadToEnd()
+        Me.TxtData.Text = pageContent
+        Dim a As String = ""
+        For i = 0 To Me.TxtData.Lines.Count - 1
+            a = Me.TxtData.Lines(i).ToString
+            ' Only lines starting with "Sale:" become sale names, listed without that prefix.
+            If a.StartsWith("Sale:") Then
+                a = a.Replace("Sale:", "")
+                Me.LstSale.Items.Add(a)
+            End If
+        Next
+
+
+    End Sub
+
+  
+
+    Private Sub CmbSite_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CmbSite.SelectedIndexChanged
+        If CmbSite.Text = "" Then Exit Sub
+        GetPlus(CmbSite.Text)
+    End Sub
+
+    Private Sub LstSale_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstSale.SelectedIndexChanged
+        If LstSale.Text = "" Then Exit Sub
+        GetItems(LstSale.Text)
+    End Sub
+
+    Public Sub GetItems(ByVal sale)
+        LstItem.Items.Clear()
+        Dim a As String = ""
+        Dim b As Integer = 0
+        Dim c As Integer = 0
+        For i = 0 To Me.TxtData.Lines.Count - 1
+            ' This tests the line read on the previous pass, so the first later line containing
+            ' "Sale" ends the list. The sale line itself is blanked on the match so it does not.
+            If b <> 0 And a.Contains("Sale") Then Exit Sub
+            a = Me.TxtData.Lines(i).ToString
+            ' Changing i skips the three lines after the sale line, because the For loop keeps the
+            ' new value.
+            If a.Contains(sale) Then b = 1 : i = i + 3 : a = ""
+            If b = 1 Then c = c + 1
+            ' Items are seven lines long and c counts within one, so only each item's first line,
+            ' its title, is listed.
+            If c = 1 And Not Me.TxtData.Lines(i).ToString.Contains("Sale:") Then Me.LstItem.Items.Add(Me.TxtData.Lines(i))
+            If c = 7 Then c = 0
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Fields sit at fixed offsets from the title line: price +1, image +2, link +3, condition +5,
+    ''' sold-out flag +6.
+    ''' </summary>
+    Public Sub ShowItem(ByVal item)
+        For i = 0 To Me.TxtData.Lines.Count - 1
+            If Me.TxtData.Lines(i) = item Then
+                Me.LabTitle.Text = Me.TxtData.Lines(i)
+                Me.LabDetails.Text = "$" & Me.TxtData.Lines(i + 1) & " (" & Me.TxtData.Lines(i + 5) & ")"
+                Buyit = Me.TxtData.Lines(i + 3)
+                FrmMain.LoadImageFromUrl(Me.TxtData.Lines(i + 2), PictureBox1)
+                If Val(Me.TxtData.Lines(i + 6)) = 1 Then
+                    Me.Button1.Text = "Sold Out"
+                Else
+                    Me.Button1.Text = "I Want One"
+                End If
+                Exit Sub
+            End If
+        Next
+
+    End Sub
+
+    Private Sub LstItem_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LstItem.SelectedIndexChanged
+        If LstItem.Text = "" Then GroupBox1.Visible = False : Exit Sub
+        GroupBox1.Visible = True
+        ShowItem(Me.LstItem.Text)
+    End Sub
+
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Buyit = "" Then Exit Sub
+        ' Process.Start opens whatever path it is given, so only web addresses are passed on.
+        If Not (Buyit.StartsWith("http://", StringComparison.OrdinalIgnoreCase) OrElse Buyit.StartsWith("https://", StringComparison.OrdinalIgnoreCase)) Then Exit Sub
+        ' Cleared so this form does not stay above the browser; a click on the form sets it again.
+        Me.TopMost = False
+        System.Diagnostics.Process.Start(Buyit)
+    End Sub
+End Class
