@@ -41,6 +41,8 @@ Public Class FrmOptions
         Options.SoundShirt = CInt(ChkShirtSound.CheckState)
         Options.PopWine = CInt(ChkWinePop.CheckState)
         Options.SoundWine = CInt(ChkWineSound.CheckState)
+        Options.PopSellout = CInt(ChkSelloutPop.CheckState)
+        Options.SoundSellout = CInt(ChkSelloutSound.CheckState)
         Options.NewItemSoundPath = TxtNewItemSound.Text
         Options.BOCSoundPath = TxtBOCSound.Text
         Options.AutoUpdate = CInt(chkAutoUpdate.CheckState)
@@ -256,6 +258,10 @@ Public Class FrmOptions
         Options.SoundShirt = CInt(ChkShirtSound.CheckState)
         Options.PopWine = CInt(ChkWinePop.CheckState)
         Options.SoundWine = CInt(ChkWineSound.CheckState)
+        Options.PopSellout = CInt(ChkSelloutPop.CheckState)
+        Options.SoundSellout = CInt(ChkSelloutSound.CheckState)
+        Options.PopTools = CInt(chkToolsPop.CheckState)
+        Options.SoundTools = CInt(chkToolsSound.CheckState)
 
         Options.NewItemSoundPath = TxtNewItemSound.Text
         Options.BOCSoundPath = TxtBOCSound.Text
