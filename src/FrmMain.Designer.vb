@@ -26,6 +26,8 @@ Partial Class FrmMain
         Me.CmdOptions = New System.Windows.Forms.Button()
         Me.CmdPlus = New System.Windows.Forms.Button()
         Me.Timer2 = New System.Windows.Forms.Timer(Me.components)
+        Me.LstSites = New System.Windows.Forms.ListBox()
+        Me.NotifyIcon1 = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.SuspendLayout()
         '
         'CmdOptions
@@ -46,11 +48,28 @@ Partial Class FrmMain
         Me.CmdPlus.Text = "Plus Sales"
         Me.CmdPlus.UseVisualStyleBackColor = True
         '
+        'Timer2
+        '
+        Me.Timer2.Interval = 1000
+        '
+        'LstSites
+        '
+        Me.LstSites.FormattingEnabled = True
+        Me.LstSites.Location = New System.Drawing.Point(12, 41)
+        Me.LstSites.Name = "LstSites"
+        Me.LstSites.Size = New System.Drawing.Size(340, 147)
+        Me.LstSites.TabIndex = 2
+        '
+        'NotifyIcon1
+        '
+        Me.NotifyIcon1.Text = "Deal Watcher"
+        '
         'FrmMain
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.ClientSize = New System.Drawing.Size(230, 47)
+        Me.ClientSize = New System.Drawing.Size(364, 200)
+        Me.Controls.Add(Me.LstSites)
         Me.Controls.Add(Me.CmdPlus)
         Me.Controls.Add(Me.CmdOptions)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -63,4 +82,6 @@ Partial Class FrmMain
     Friend WithEvents CmdOptions As System.Windows.Forms.Button
     Friend WithEvents CmdPlus As System.Windows.Forms.Button
     Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents LstSites As System.Windows.Forms.ListBox
+    Friend WithEvents NotifyIcon1 As System.Windows.Forms.NotifyIcon
 End Class

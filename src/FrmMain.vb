@@ -1,8 +1,14 @@
 ''' <summary>
-''' Main window. It reads settings.cfg into Options on load, opens the Options dialog and the Plus
-''' viewer, and fetches pictures for the other forms.
+''' Main window. It reads settings.cfg into Options on load, shows each site's current item and
+''' checks the sites for new items, opens the Options dialog and the Plus viewer, and fetches
+''' pictures for the other forms.
 ''' </summary>
 Public Class FrmMain
+    ''' <summary>The sites that FrmPlus lists, in the order of LstSites' lines.</summary>
+    Private ReadOnly Sites As String() = {"Woot", "Accessories", "Electronics", "Computers", "Tools", "Home", "Sport", "Kids", "Shirt", "Wine", "Sellout"}
+    ''' <summary>Title of each site's current item at the last check; Nothing before the first.</summary>
+    Private ReadOnly Current(Sites.Length - 1) As String
+
     Private Sub FrmMain_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' The same path and line order that FrmOptions.Button1_Click writes. Without the file,
         ' Options keeps its values.
@@ -45,6 +51,93 @@ Public Class FrmMain
 
         Me.TopMost = Options.AlwaysOnTop
         Timer2.Enabled = Options.AutoUpdate
+        LstSites.Items.AddRange(Sites)
+        CheckSites()
+    End Sub
+
+    Private Sub Timer2_Tick(sender As System.Object, e As System.EventArgs) Handles Timer2.Tick
+        ' LastUpdate counts the seconds since the last check. Light Mode checks less often.
+        LastUpdate += 1
+        If LastUpdate >= If(Options.LightMode, 120, 30) Then
+            LastUpdate = 0
+            CheckSites()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Reads each site's feed, as FrmPlus.GetPlus does, and shows its current item, the first one.
+    ''' A current item other than the previous check's is a new item.
+    ''' </summary>
+    Private Sub CheckSites()
+        For i = 0 To Sites.Length - 1
+            Try
+                Dim lines As String() = New System.Net.WebClient().DownloadString("http://deals-feed.example/rss/" & Sites(i) & ".txt").Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
+                ' The title is the third line after the first "Sale:" line; the other fields
+                ' follow at the offsets FrmPlus.ShowItem uses.
+                Dim t As Integer = Array.FindIndex(lines, Function(line) line.StartsWith("Sale:")) + 3
+                LstSites.Items(i) = Sites(i) & ": " & lines(t) & " $" & lines(t + 1)
+                Dim previous As String = Current(i)
+                Current(i) = lines(t)
+                If previous IsNot Nothing AndAlso previous <> lines(t) Then NewItem(i, lines, t)
+            Catch ex As Exception
+                ' The site keeps its line and is tried again at the next check.
+            End Try
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows a popup and plays a sound for a new item, as the site's Pop and Sound options say. A
+    ''' Bag of Crap on the first site has its own two options and sound instead.
+    ''' </summary>
+    Private Sub NewItem(ByVal site As Integer, ByVal lines As String(), ByVal t As Integer)
+        Dim pops As Boolean() = {Options.PopWoot, Options.PopAccessories, Options.PopTech, Options.PopComputers, Options.PopTools, Options.PopHome, Options.PopSport, Options.PopKids, Options.PopShirt, Options.PopWine, Options.PopSellout}
+        Dim sounds As Boolean() = {Options.SoundWoot, Options.SoundAccessories, Options.SoundTech, Options.SoundComputers, Options.SoundTools, Options.SoundHome, Options.SoundSport, Options.SoundKids, Options.SoundShirt, Options.SoundWine, Options.SoundSellout}
+        Dim pop As Boolean = pops(site)
+        Dim sound As Boolean = sounds(site)
+        Dim boc As Boolean = site = 0 AndAlso lines(t).IndexOf("Bag of Crap", StringComparison.OrdinalIgnoreCase) >= 0
+        If boc Then pop = Options.PopBOC : sound = Options.SoundBOC
+
+        If pop Then
+            Dim popup As New FrmPopup()
+            popup.LabSite.Text = Sites(site)
+            popup.LabTitle.Text = lines(t)
+            popup.LabDetails.Text = "$" & lines(t + 1) & " (" & lines(t + 5) & ")"
+            LoadImageFromUrl(lines(t + 2), popup.PictureBox1)
+            popup.Show()
+        End If
+        If sound And boc Then
+            PlaySound(Options.BOCSoundPath, My.Resources.siren)
+        ElseIf sound Then
+            PlaySound(Options.NewItemSoundPath, My.Resources.warp)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Plays the file, or the built-in sound when the path is "Default", as the Options dialog's
+    ''' Test buttons do.
+    ''' </summary>
+    Private Sub PlaySound(ByVal path As String, ByVal builtIn As IO.Stream)
+        If path <> "Default" Then
+            My.Computer.Audio.Play(path, AudioPlayMode.Background)
+        Else
+            My.Computer.Audio.Play(builtIn, AudioPlayMode.Background)
+        End If
+    End Sub
+
+    Private Sub FrmMain_Resize(sender As System.Object, e As System.EventArgs) Handles Me.Resize
+        ' Show() on the way back from the tray raises Resize while still minimized; the icon is
+        ' still up then, so the window is not hidden again.
+        If Me.WindowState = FormWindowState.Minimized And Options.MintoTray And Not NotifyIcon1.Visible Then
+            NotifyIcon1.Icon = Me.Icon
+            NotifyIcon1.Visible = True
+            Me.Hide()
+        End If
+    End Sub
+
+    Private Sub NotifyIcon1_DoubleClick(sender As System.Object, e As System.EventArgs) Handles NotifyIcon1.DoubleClick
+        Me.Show()
+        Me.WindowState = FormWindowState.Normal
+        NotifyIcon1.Visible = False
     End Sub
 
     Private Sub CmdOptions_Click(sender As System.Object, e As System.EventArgs) Handles CmdOptions.Click
@@ -62,12 +155,7 @@ Public Class FrmMain
     Public Sub LoadImageFromUrl(ByVal url As String, ByVal box As PictureBox)
         box.Image = Nothing
         Try
-            Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create(url)
-            Dim response As System.Net.HttpWebResponse = request.GetResponse()
-            Dim picture As New IO.MemoryStream()
-            response.GetResponseStream().CopyTo(picture)
-            response.Close()
-            box.Image = Image.FromStream(picture)
+            box.Image = Image.FromStream(New IO.MemoryStream(New System.Net.WebClient().DownloadData(url)))
         Catch ex As Exception
         End Try
     End Sub

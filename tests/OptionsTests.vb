@@ -5,6 +5,7 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub SaveAsDefaultIsReadBackByTheNextStart()
+        Serve()
         Options = New Opt()
         Dim dialog As New FrmOptions()
         dialog.Show()
