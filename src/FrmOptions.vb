@@ -164,20 +164,11 @@ Public Class FrmOptions
     End Sub
 
     Private Sub CmdTestNew_Click(sender As System.Object, e As System.EventArgs) Handles CmdTestNew.Click
-        ' Any other text is treated as a file path.
-        If TxtNewItemSound.Text <> "Default" Then
-            My.Computer.Audio.Play(TxtNewItemSound.Text, AudioPlayMode.Background)
-        Else
-            My.Computer.Audio.Play(My.Resources.warp, AudioPlayMode.Background)
-        End If
+        FrmMain.PlaySound(TxtNewItemSound.Text, My.Resources.warp)
     End Sub
 
     Private Sub CmdTestBOC_Click(sender As System.Object, e As System.EventArgs) Handles CmdTestBOC.Click
-        If TxtBOCSound.Text <> "Default" Then
-            My.Computer.Audio.Play(TxtBOCSound.Text, AudioPlayMode.Background)
-        Else
-            My.Computer.Audio.Play(My.Resources.siren, AudioPlayMode.Background)
-        End If
+        FrmMain.PlaySound(TxtBOCSound.Text, My.Resources.siren)
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
