@@ -41,8 +41,9 @@ Public Module FeedServer
         ' A proxy request names the whole address, a direct one only the path; both end up here.
         Dim target As New Uri(New Uri("http://localhost/"), requestLine.Split(" "c)(1))
         Dim file As String = IO.Path.Combine(folder, Uri.UnescapeDataString(target.AbsolutePath).TrimStart("/"c))
-        Dim body As Byte() = If(IO.File.Exists(file), IO.File.ReadAllBytes(file), New Byte() {})
-        Dim status As String = If(IO.File.Exists(file), "200 OK", "404 Not Found")
+        Dim found As Boolean = IO.File.Exists(file)
+        Dim body As Byte() = If(found, IO.File.ReadAllBytes(file), New Byte() {})
+        Dim status As String = If(found, "200 OK", "404 Not Found")
         Dim head As Byte() = Text.Encoding.ASCII.GetBytes("HTTP/1.0 " & status & vbCrLf & "Content-Length: " & body.Length & vbCrLf & "Connection: close" & vbCrLf & vbCrLf)
         stream.Write(head, 0, head.Length)
         stream.Write(body, 0, body.Length)
