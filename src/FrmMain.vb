@@ -113,10 +113,10 @@ Public Class FrmMain
     End Sub
 
     ''' <summary>
-    ''' Plays the built-in sound when the path is "Default"; any other text is treated as a file
-    ''' path. New items and the Options dialog's Test buttons play through here.
+    ''' Plays the file, or the built-in sound when the path is "Default", as the Options dialog's
+    ''' Test buttons do.
     ''' </summary>
-    Public Sub PlaySound(ByVal path As String, ByVal builtIn As IO.Stream)
+    Private Sub PlaySound(ByVal path As String, ByVal builtIn As IO.Stream)
         If path <> "Default" Then
             My.Computer.Audio.Play(path, AudioPlayMode.Background)
         Else

@@ -164,11 +164,20 @@ Public Class FrmOptions
     End Sub
 
     Private Sub CmdTestNew_Click(sender As System.Object, e As System.EventArgs) Handles CmdTestNew.Click
-        FrmMain.PlaySound(TxtNewItemSound.Text, My.Resources.warp)
+        ' Any other text is treated as a file path.
+        If TxtNewItemSound.Text <> "Default" Then
+            My.Computer.Audio.Play(TxtNewItemSound.Text, AudioPlayMode.Background)
+        Else
+            My.Computer.Audio.Play(My.Resources.warp, AudioPlayMode.Background)
+        End If
     End Sub
 
     Private Sub CmdTestBOC_Click(sender As System.Object, e As System.EventArgs) Handles CmdTestBOC.Click
-        FrmMain.PlaySound(TxtBOCSound.Text, My.Resources.siren)
+        If TxtBOCSound.Text <> "Default" Then
+            My.Computer.Audio.Play(TxtBOCSound.Text, AudioPlayMode.Background)
+        Else
+            My.Computer.Audio.Play(My.Resources.siren, AudioPlayMode.Background)
+        End If
     End Sub
 
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
