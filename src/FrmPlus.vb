@@ -19,11 +19,18 @@ Public Class FrmPlus
         TxtData.Clear()
         LstSale.Items.Clear()
         LstItem.Items.Clear()
-        Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("http://deals-feed.example/rss/" & type & ".txt")
-        Dim response As System.Net.HttpWebResponse = request.GetResponse()
-        Dim reader As New System.IO.StreamReader(response.GetResponseStream())
-        Dim pageContent As String = reader.ReadToEnd()
-        Me.TxtData.Text = pageContent
+        Try
+            Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("http://deals-feed.example/rss/" & type & ".txt")
+            Dim response As System.Net.HttpWebResponse = request.GetResponse()
+            Dim reader As New System.IO.StreamReader(response.GetResponseStream())
+            Dim pageContent As String = reader.ReadToEnd()
+            Me.TxtData.Text = pageContent
+            reader.Close()
+            response.Close()
+        Catch ex As System.Net.WebException
+            ' An unreachable feed or an error status leaves the lists empty.
+            Exit Sub
+        End Try
         Dim a As String = ""
         For i = 0 To Me.TxtData.Lines.Count - 1
             a = Me.TxtData.Lines(i).ToString

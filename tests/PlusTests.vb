@@ -7,6 +7,9 @@ Public Class PlusTests
         main.Show()
         main.CmdPlus.PerformClick()
         Dim plus As FrmPlus = WindowsApplication1.My.MyProject.Forms.FrmPlus
+        ' No feed is served for Wine, so its request ends in an error status.
+        plus.CmbSite.SelectedItem = "Wine"
+        Assert.Equal(0, plus.LstSale.Items.Count)
 
         plus.CmbSite.SelectedItem = "Home"
         Assert.Equal(New Object() {"Bedroom", "Kitchen"}, plus.LstSale.Items.Cast(Of Object)().ToArray())
