@@ -95,6 +95,9 @@ Public Class FrmOptions
             ChkComputersPop.Checked = Options.PopComputers
             ChkComputersSound.Checked = Options.SoundComputers
 
+            ChkToolsPop.Checked = Options.PopTools
+            ChkToolsSound.Checked = Options.SoundTools
+
             ChkHomePop.Checked = Options.PopHome
             ChkHomeSound.Checked = Options.SoundHome
             ChkSportPop.Checked = Options.PopSport

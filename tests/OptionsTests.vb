@@ -50,6 +50,16 @@ Public Class OptionsTests
     End Sub
 
     <Fact>
+    Public Sub ApplyRightAfterOpeningKeepsEveryOption()
+        Options = New Opt() With {.PopTime = 20, .NewItemSoundPath = "Default", .BOCSoundPath = "Default"}
+        Dim opened As Opt = Options
+        Dim dialog As New FrmOptions()
+        dialog.Show()
+        dialog.CmdApplyNotifications.PerformClick()
+        Assert.Equal(opened, Options)
+    End Sub
+
+    <Fact>
     Public Sub ApplyAndSaveCarrySelloutAndToolsIntoOptions()
         Try
             For Each save As Boolean In {False, True}
