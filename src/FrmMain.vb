@@ -114,11 +114,11 @@ Public Class FrmMain
 
     ''' <summary>
     ''' Plays the file, or the built-in sound when the path is "Default", as the Options dialog's
-    ''' Test buttons do.
+    ''' Test buttons do. A file that cannot be found plays nothing.
     ''' </summary>
     Private Sub PlaySound(ByVal path As String, ByVal builtIn As IO.Stream)
         If path <> "Default" Then
-            My.Computer.Audio.Play(path, AudioPlayMode.Background)
+            If IO.File.Exists(path) Then My.Computer.Audio.Play(path, AudioPlayMode.Background)
         Else
             My.Computer.Audio.Play(builtIn, AudioPlayMode.Background)
         End If

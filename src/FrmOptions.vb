@@ -169,7 +169,11 @@ Public Class FrmOptions
     Private Sub CmdTestNew_Click(sender As System.Object, e As System.EventArgs) Handles CmdTestNew.Click
         ' Any other text is treated as a file path.
         If TxtNewItemSound.Text <> "Default" Then
-            My.Computer.Audio.Play(TxtNewItemSound.Text, AudioPlayMode.Background)
+            If File.Exists(TxtNewItemSound.Text) Then
+                My.Computer.Audio.Play(TxtNewItemSound.Text, AudioPlayMode.Background)
+            Else
+                MsgBox("Could not find the file " & TxtNewItemSound.Text, MsgBoxStyle.Exclamation, "New Item Sound")
+            End If
         Else
             My.Computer.Audio.Play(My.Resources.warp, AudioPlayMode.Background)
         End If
@@ -177,7 +181,11 @@ Public Class FrmOptions
 
     Private Sub CmdTestBOC_Click(sender As System.Object, e As System.EventArgs) Handles CmdTestBOC.Click
         If TxtBOCSound.Text <> "Default" Then
-            My.Computer.Audio.Play(TxtBOCSound.Text, AudioPlayMode.Background)
+            If File.Exists(TxtBOCSound.Text) Then
+                My.Computer.Audio.Play(TxtBOCSound.Text, AudioPlayMode.Background)
+            Else
+                MsgBox("Could not find the file " & TxtBOCSound.Text, MsgBoxStyle.Exclamation, "BOC Sound")
+            End If
         Else
             My.Computer.Audio.Play(My.Resources.siren, AudioPlayMode.Background)
         End If
