@@ -7,7 +7,7 @@ Public Class FrmPlus
         Me.TopMost = True
     End Sub
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub FrmPlus_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.BringToFront()
     End Sub
 
