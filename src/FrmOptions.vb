@@ -45,11 +45,11 @@ Public Class FrmOptions
         Options.SoundSellout = CInt(ChkSelloutSound.CheckState)
         Options.NewItemSoundPath = TxtNewItemSound.Text
         Options.BOCSoundPath = TxtBOCSound.Text
-        Options.AutoUpdate = CInt(chkAutoUpdate.CheckState)
-        Options.PopTools = CInt(chkToolsPop.CheckState)
-        Options.SoundTools = CInt(chkToolsSound.CheckState)
-        Options.SoundComputers = CInt(chkComputersSound.CheckState)
-        Options.PopComputers = CInt(chkComputersPop.CheckState)
+        Options.AutoUpdate = CInt(ChkAutoUpdate.CheckState)
+        Options.PopTools = CInt(ChkToolsPop.CheckState)
+        Options.SoundTools = CInt(ChkToolsSound.CheckState)
+        Options.SoundComputers = CInt(ChkComputersSound.CheckState)
+        Options.PopComputers = CInt(ChkComputersPop.CheckState)
 
         If Options.AlwaysOnTop Then
             FrmMain.TopMost = True
@@ -232,13 +232,13 @@ Public Class FrmOptions
         FileWrite.WriteLine(CInt(ChkSelloutSound.CheckState))
         FileWrite.WriteLine(TxtNewItemSound.Text)
         FileWrite.WriteLine(TxtBOCSound.Text)
-        FileWrite.WriteLine(CInt(chkAutoUpdate.CheckState))
-        FileWrite.WriteLine(CInt(chkToolsPop.CheckState))
-        FileWrite.WriteLine(CInt(chkToolsSound.CheckState))
-        FileWrite.WriteLine(CInt(chkAccessoriesPop.CheckState))
-        FileWrite.WriteLine(CInt(chkAccessoriesSound.CheckState))
-        FileWrite.WriteLine(CInt(chkComputersPop.CheckState))
-        FileWrite.WriteLine(CInt(chkComputersSound.CheckState))
+        FileWrite.WriteLine(CInt(ChkAutoUpdate.CheckState))
+        FileWrite.WriteLine(CInt(ChkToolsPop.CheckState))
+        FileWrite.WriteLine(CInt(ChkToolsSound.CheckState))
+        FileWrite.WriteLine(CInt(ChkAccessoriesPop.CheckState))
+        FileWrite.WriteLine(CInt(ChkAccessoriesSound.CheckState))
+        FileWrite.WriteLine(CInt(ChkComputersPop.CheckState))
+        FileWrite.WriteLine(CInt(ChkComputersSound.CheckState))
 
         ' Closing flushes the buffered lines to disk before the in-memory options are updated.
         FileWrite.Close()
@@ -255,10 +255,10 @@ Public Class FrmOptions
         Options.SoundBOC = CInt(ChkBOCSound.CheckState)
         Options.PopTech = CInt(ChkTechPop.CheckState)
         Options.SoundTech = CInt(ChkTechSound.CheckState)
-        Options.SoundComputers = CInt(chkComputersSound.CheckState)
-        Options.PopComputers = CInt(chkComputersPop.CheckState)
-        Options.PopAccessories = CInt(chkAccessoriesPop.CheckState)
-        Options.SoundAccessories = CInt(chkAccessoriesSound.CheckState)
+        Options.SoundComputers = CInt(ChkComputersSound.CheckState)
+        Options.PopComputers = CInt(ChkComputersPop.CheckState)
+        Options.PopAccessories = CInt(ChkAccessoriesPop.CheckState)
+        Options.SoundAccessories = CInt(ChkAccessoriesSound.CheckState)
         Options.PopHome = CInt(ChkHomePop.CheckState)
         Options.SoundHome = CInt(ChkHomeSound.CheckState)
         Options.PopSport = CInt(ChkSportPop.CheckState)
@@ -271,12 +271,12 @@ Public Class FrmOptions
         Options.SoundWine = CInt(ChkWineSound.CheckState)
         Options.PopSellout = CInt(ChkSelloutPop.CheckState)
         Options.SoundSellout = CInt(ChkSelloutSound.CheckState)
-        Options.PopTools = CInt(chkToolsPop.CheckState)
-        Options.SoundTools = CInt(chkToolsSound.CheckState)
+        Options.PopTools = CInt(ChkToolsPop.CheckState)
+        Options.SoundTools = CInt(ChkToolsSound.CheckState)
 
         Options.NewItemSoundPath = TxtNewItemSound.Text
         Options.BOCSoundPath = TxtBOCSound.Text
-        Options.AutoUpdate = CInt(chkAutoUpdate.CheckState)
+        Options.AutoUpdate = CInt(ChkAutoUpdate.CheckState)
 
         If Options.AlwaysOnTop Then
             FrmMain.TopMost = True
