@@ -23,8 +23,7 @@ Public Class FrmPlus
             Dim request As System.Net.HttpWebRequest = System.Net.HttpWebRequest.Create("http://deals-feed.example/rss/" & type & ".txt")
             Dim response As System.Net.HttpWebResponse = request.GetResponse()
             Dim reader As New System.IO.StreamReader(response.GetResponseStream())
-            Dim pageContent As String = reader.ReadToEnd()
-            Me.TxtData.Text = pageContent
+            Me.TxtData.Text = reader.ReadToEnd()
             reader.Close()
             response.Close()
         Catch ex As System.Net.WebException
@@ -33,7 +32,7 @@ Public Class FrmPlus
         End Try
         Dim a As String = ""
         For i = 0 To Me.TxtData.Lines.Count - 1
-            a = Me.TxtData.Lines(i).ToString
+            a = Me.TxtData.Lines(i)
             ' Only lines starting with "Sale:" become sale names, listed without that prefix.
             If a.StartsWith("Sale:") Then
                 a = a.Replace("Sale:", "")
@@ -65,14 +64,14 @@ Public Class FrmPlus
             ' This tests the line read on the previous pass, so the first later line containing
             ' "Sale" ends the list. The sale line itself is blanked on the match so it does not.
             If b <> 0 And a.Contains("Sale") Then Exit Sub
-            a = Me.TxtData.Lines(i).ToString
+            a = Me.TxtData.Lines(i)
             ' Changing i skips the three lines after the sale line, because the For loop keeps the
             ' new value.
             If a.Contains(sale) Then b = 1 : i = i + 3 : a = ""
             If b = 1 Then c = c + 1
             ' Items are seven lines long and c counts within one, so only each item's first line,
             ' its title, is listed.
-            If c = 1 And Not Me.TxtData.Lines(i).ToString.Contains("Sale:") Then Me.LstItem.Items.Add(Me.TxtData.Lines(i))
+            If c = 1 And Not Me.TxtData.Lines(i).Contains("Sale:") Then Me.LstItem.Items.Add(Me.TxtData.Lines(i))
             If c = 7 Then c = 0
         Next
     End Sub
