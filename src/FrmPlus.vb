@@ -30,13 +30,13 @@ Public Class FrmPlus
             ' An unreachable feed or an error status leaves the lists empty.
             Exit Sub
         End Try
-        Dim a As String = ""
+        Dim line As String = ""
         For i = 0 To Me.TxtData.Lines.Count - 1
-            a = Me.TxtData.Lines(i)
+            line = Me.TxtData.Lines(i)
             ' Only lines starting with "Sale:" become sale names, listed without that prefix.
-            If a.StartsWith("Sale:") Then
-                a = a.Replace("Sale:", "")
-                Me.LstSale.Items.Add(a)
+            If line.StartsWith("Sale:") Then
+                line = line.Replace("Sale:", "")
+                Me.LstSale.Items.Add(line)
             End If
         Next
 
@@ -57,22 +57,22 @@ Public Class FrmPlus
 
     Public Sub GetItems(ByVal sale)
         LstItem.Items.Clear()
-        Dim a As String = ""
-        Dim b As Integer = 0
-        Dim c As Integer = 0
+        Dim line As String = ""
+        Dim found As Integer = 0
+        Dim itemLine As Integer = 0
         For i = 0 To Me.TxtData.Lines.Count - 1
             ' This tests the line read on the previous pass, so the first later line containing
             ' "Sale" ends the list. The sale line itself is blanked on the match so it does not.
-            If b <> 0 And a.Contains("Sale") Then Exit Sub
-            a = Me.TxtData.Lines(i)
+            If found <> 0 And line.Contains("Sale") Then Exit Sub
+            line = Me.TxtData.Lines(i)
             ' Changing i skips the three lines after the sale line, because the For loop keeps the
             ' new value.
-            If a.Contains(sale) Then b = 1 : i = i + 3 : a = ""
-            If b = 1 Then c = c + 1
-            ' Items are seven lines long and c counts within one, so only each item's first line,
-            ' its title, is listed.
-            If c = 1 And Not Me.TxtData.Lines(i).Contains("Sale:") Then Me.LstItem.Items.Add(Me.TxtData.Lines(i))
-            If c = 7 Then c = 0
+            If line.Contains(sale) Then found = 1 : i = i + 3 : line = ""
+            If found = 1 Then itemLine = itemLine + 1
+            ' Items are seven lines long and itemLine counts within one, so only each item's first
+            ' line, its title, is listed.
+            If itemLine = 1 And Not Me.TxtData.Lines(i).Contains("Sale:") Then Me.LstItem.Items.Add(Me.TxtData.Lines(i))
+            If itemLine = 7 Then itemLine = 0
         Next
     End Sub
 
