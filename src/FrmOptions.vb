@@ -20,7 +20,7 @@ Public Class FrmOptions
         Options.MintoTray = CInt(ChkTray.CheckState)
         ' NumPopTimer is limited to 10 to 30 seconds in steps of 5, so PopTime stays in that
         ' range.
-        Options.PopTime = CInt(Val(NumPopTimer.Value))
+        Options.PopTime = CInt(NumPopTimer.Value)
         Options.LightMode = CInt(ChkLightMode.CheckState)
 
         Options.PopWoot = CInt(ChkWootPop.CheckState)
@@ -80,7 +80,7 @@ Public Class FrmOptions
         Try
             ChkTop.Checked = Options.AlwaysOnTop
             ChkTray.Checked = Options.MintoTray
-            NumPopTimer.Value = CDec(Val(Options.PopTime))
+            NumPopTimer.Value = Options.PopTime
             ChkLightMode.Checked = Options.LightMode
             ChkWootPop.Checked = Options.PopWoot
             ChkWootSound.Checked = Options.SoundWoot
@@ -117,7 +117,7 @@ Public Class FrmOptions
         Catch ex As Exception
             ' This falls back to the designer's 15 seconds. Any controls not loaded yet stay at
             ' their designer values.
-            NumPopTimer.Value = CDec(15)
+            NumPopTimer.Value = 15
 
         End Try
 
@@ -247,7 +247,7 @@ Public Class FrmOptions
         ' reload.
         Options.AlwaysOnTop = CInt(ChkTop.CheckState)
         Options.MintoTray = CInt(ChkTray.CheckState)
-        Options.PopTime = CInt(Val(NumPopTimer.Value))
+        Options.PopTime = CInt(NumPopTimer.Value)
         Options.LightMode = CInt(ChkLightMode.CheckState)
         Options.PopWoot = CInt(ChkWootPop.CheckState)
         Options.SoundWoot = CInt(ChkWootSound.CheckState)
