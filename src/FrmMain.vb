@@ -74,11 +74,11 @@ Public Class FrmMain
                 Dim lines As String() = New System.Net.WebClient().DownloadString("http://deals-feed.example/rss/" & Sites(i) & ".txt").Split(New String() {vbCrLf, vbLf}, StringSplitOptions.None)
                 ' The title is the third line after the first "Sale:" line; the other fields
                 ' follow at the offsets FrmPlus.ShowItem uses.
-                Dim t As Integer = Array.FindIndex(lines, Function(line) line.StartsWith("Sale:")) + 3
-                LstSites.Items(i) = Sites(i) & ": " & lines(t) & " $" & lines(t + 1)
+                Dim titleLine As Integer = Array.FindIndex(lines, Function(line) line.StartsWith("Sale:")) + 3
+                LstSites.Items(i) = Sites(i) & ": " & lines(titleLine) & " $" & lines(titleLine + 1)
                 Dim previous As String = Current(i)
-                Current(i) = lines(t)
-                If previous IsNot Nothing AndAlso previous <> lines(t) Then NewItem(i, lines, t)
+                Current(i) = lines(titleLine)
+                If previous IsNot Nothing AndAlso previous <> lines(titleLine) Then NewItem(i, lines, titleLine)
             Catch ex As Exception
                 ' The site keeps its line and is tried again at the next check.
             End Try
@@ -89,20 +89,20 @@ Public Class FrmMain
     ''' Shows a popup and plays a sound for a new item, as the site's Pop and Sound options say. A
     ''' Bag of Crap on the first site has its own two options and sound instead.
     ''' </summary>
-    Private Sub NewItem(ByVal site As Integer, ByVal lines As String(), ByVal t As Integer)
+    Private Sub NewItem(ByVal site As Integer, ByVal lines As String(), ByVal titleLine As Integer)
         Dim pops As Boolean() = {Options.PopWoot, Options.PopAccessories, Options.PopTech, Options.PopComputers, Options.PopTools, Options.PopHome, Options.PopSport, Options.PopKids, Options.PopShirt, Options.PopWine, Options.PopSellout}
         Dim sounds As Boolean() = {Options.SoundWoot, Options.SoundAccessories, Options.SoundTech, Options.SoundComputers, Options.SoundTools, Options.SoundHome, Options.SoundSport, Options.SoundKids, Options.SoundShirt, Options.SoundWine, Options.SoundSellout}
         Dim pop As Boolean = pops(site)
         Dim sound As Boolean = sounds(site)
-        Dim boc As Boolean = site = 0 AndAlso lines(t).IndexOf("Bag of Crap", StringComparison.OrdinalIgnoreCase) >= 0
+        Dim boc As Boolean = site = 0 AndAlso lines(titleLine).IndexOf("Bag of Crap", StringComparison.OrdinalIgnoreCase) >= 0
         If boc Then pop = Options.PopBOC : sound = Options.SoundBOC
 
         If pop Then
             Dim popup As New FrmPopup()
             popup.LabSite.Text = Sites(site)
-            popup.LabTitle.Text = lines(t)
-            popup.LabDetails.Text = "$" & lines(t + 1) & " (" & lines(t + 5) & ")"
-            LoadImageFromUrl(lines(t + 2), popup.PictureBox1)
+            popup.LabTitle.Text = lines(titleLine)
+            popup.LabDetails.Text = "$" & lines(titleLine + 1) & " (" & lines(titleLine + 5) & ")"
+            LoadImageFromUrl(lines(titleLine + 2), popup.PictureBox1)
             popup.Show()
         End If
         If sound And boc Then
